@@ -3,7 +3,7 @@
 
 ''' <summary>
 ''' Each test starts on an empty test database (but for the admin login) and ends with the main
-''' window closed the way a user closes it.
+''' window closed the way a user closes it and every form disposed, so the next test gets new ones.
 ''' </summary>
 Public MustInherit Class Uji
     Implements IDisposable
@@ -26,6 +26,9 @@ Public MustInherit Class Uji
 
     Sub Dispose() Implements IDisposable.Dispose
         If Forms.MainMenu.Visible Then Jawab(AddressOf Forms.MainMenu.Close, AddressOf Ya)
+        For Each form In Forms.GetType().GetProperties()
+            form.SetValue(Forms, Nothing)
+        Next
     End Sub
 
     Shared Sub Ya(m As Form)
