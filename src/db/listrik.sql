@@ -2,7 +2,7 @@
 -- stat is 'A' while a row is live and 'D' once it is deleted.
 CREATE TABLE user (
   id_user INT AUTO_INCREMENT PRIMARY KEY,
-  username VARCHAR(50) NOT NULL UNIQUE,
+  username VARCHAR(50) NOT NULL,
   password VARCHAR(100) NOT NULL,
   nama VARCHAR(100) NOT NULL,
   level ENUM('Admin', 'Petugas') NOT NULL
