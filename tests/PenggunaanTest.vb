@@ -6,8 +6,8 @@ Public Class PenggunaanTest
     End Function
 
     Shared Function Isi(awal As String, akhir As String) As Frm_Penggunaan
-        SQLControl.Query("INSERT INTO tarif (daya, tarifperkwh) VALUES (900, 1352)")
-        SQLControl.Query("INSERT INTO pelanggan (nomor_kwh, nama_pelanggan, alamat, id_tarif, stat) VALUES ('5300001', 'Asep', 'Bandung', LAST_INSERT_ID(), 'A')")
+        SQLControl.Query("INSERT INTO tarif (daya, tarifperkwh) VALUES (900, 1352); " &
+                         "INSERT INTO pelanggan (nomor_kwh, nama_pelanggan, alamat, id_tarif, stat) VALUES ('5300001', 'Asep', 'Bandung', LAST_INSERT_ID(), 'A')")
         Mulai("admin", "admin")
         Forms.MainMenu.ToolPenggunaan.PerformClick()
         Dim g = Forms.Frm_Penggunaan
