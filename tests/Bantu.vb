@@ -68,6 +68,11 @@ Public MustInherit Class Uji
         Return judul
     End Function
 
+    ''' <summary>The rows of a query on the test database, each as its values joined by "/".</summary>
+    Shared Function Baris(sql As String) As String()
+        Return SQLControl.Query(sql).Rows.Cast(Of DataRow).Select(Function(r) String.Join("/", r.ItemArray)).ToArray()
+    End Function
+
     ''' <summary>Starts the main window as the program does and logs in through its dialog.</summary>
     Shared Sub Mulai(username As String, password As String)
         Jawab(AddressOf Forms.MainMenu.Show, Sub(f) Masuk(f, username, password))

@@ -2,7 +2,7 @@ Public Class PelangganTest
     Inherits Uji
 
     Shared Function Pelanggan() As String()
-        Return SQLControl.Query("SELECT p.nomor_kwh, p.nama_pelanggan, p.alamat, t.daya, p.stat FROM pelanggan p JOIN tarif t ON t.id_tarif = p.id_tarif ORDER BY p.id_pelanggan").Rows.Cast(Of DataRow).Select(Function(r) $"{r(0)}/{r(1)}/{r(2)}/{r(3)}/{r(4)}").ToArray()
+        Return Baris("SELECT p.nomor_kwh, p.nama_pelanggan, p.alamat, t.daya, p.stat FROM pelanggan p JOIN tarif t ON t.id_tarif = p.id_tarif ORDER BY p.id_pelanggan")
     End Function
 
     Shared Function JumlahPelanggan() As String

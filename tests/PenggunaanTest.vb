@@ -2,7 +2,7 @@ Public Class PenggunaanTest
     Inherits Uji
 
     Shared Function Tagihan() As String()
-        Return SQLControl.Query("SELECT g.meter_awal, g.meter_akhir, g.stat, t.jumlah_meter, t.status, t.stat FROM penggunaan g JOIN tagihan t ON t.id_penggunaan = g.id_penggunaan").Rows.Cast(Of DataRow).Select(Function(r) String.Join("/", r.ItemArray)).ToArray()
+        Return Baris("SELECT g.meter_awal, g.meter_akhir, g.stat, t.jumlah_meter, t.status, t.stat FROM penggunaan g JOIN tagihan t ON t.id_penggunaan = g.id_penggunaan")
     End Function
 
     Shared Function Isi(awal As String, akhir As String) As Frm_Penggunaan

@@ -2,7 +2,7 @@ Public Class TarifTest
     Inherits Uji
 
     Shared Function Tarif() As String()
-        Return SQLControl.Query("SELECT daya, tarifperkwh FROM tarif").Rows.Cast(Of DataRow).Select(Function(r) $"{r(0)}/{r(1)}").ToArray()
+        Return Baris("SELECT daya, tarifperkwh FROM tarif")
     End Function
 
     <Fact>

@@ -2,7 +2,7 @@ Public Class UserTest
     Inherits Uji
 
     Shared Function Users() As String()
-        Return SQLControl.Query("SELECT username, password, nama, level FROM user ORDER BY id_user").Rows.Cast(Of DataRow).Select(Function(r) $"{r(0)}/{r(1)}/{r(2)}/{r(3)}").ToArray()
+        Return Baris("SELECT username, password, nama, level FROM user ORDER BY id_user")
     End Function
 
     <Fact>
