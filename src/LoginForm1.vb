@@ -28,6 +28,8 @@ Public Class LoginForm1
             tombol.Visible = admin
             tombol.Enabled = admin
         Next
+        ' The dialog is shown again after logout, so it keeps no password for the next user.
+        PasswordTextBox.Text = ""
         Me.Close()
     End Sub
 

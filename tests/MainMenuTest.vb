@@ -59,7 +59,11 @@ Public Class MainMenuTest
     Sub LogoutMenyembunyikanTombol()
         Mulai("admin", "admin")
         Assert.Equal({"Logout", "Login"}, Jawab(AddressOf Forms.MainMenu.LogoutToolStripMenuItem1.PerformClick,
-                                                AddressOf Ya, Sub(f) DirectCast(f, LoginForm1).Cancel.PerformClick()))
+                                                AddressOf Ya,
+                                                Sub(f)
+                                                    Assert.Equal("", DirectCast(f, LoginForm1).PasswordTextBox.Text)
+                                                    DirectCast(f, LoginForm1).Cancel.PerformClick()
+                                                End Sub))
         Assert.Equal({"", "", ""}, SQLControl.USERDATA)
         Assert.Equal("Login", Forms.MainMenu.nama_user.Text)
         Assert.False(Forms.MainMenu.Panel6.Visible)
