@@ -90,7 +90,7 @@ Public Class MainMenu
 
         Frm_Penggunaan.Close()
         Frm_Pembayaran.Close()
-        Frm_Penggunaan.Close()
+        Frm_Pelanggan.Close()
         Frm_Laporan.Close()
     End Sub
 

@@ -58,6 +58,8 @@ Public Class MainMenuTest
     <Fact>
     Sub LogoutMenyembunyikanTombol()
         Mulai("admin", "admin")
+        Forms.MainMenu.ToolPelanggan.PerformClick()
+        Dim pelanggan = Forms.Frm_Pelanggan
         Assert.Equal({"Logout", "Login"}, Jawab(AddressOf Forms.MainMenu.LogoutToolStripMenuItem1.PerformClick,
                                                 AddressOf Ya,
                                                 Sub(f)
@@ -67,6 +69,7 @@ Public Class MainMenuTest
         Assert.Equal({"", "", ""}, SQLControl.USERDATA)
         Assert.Equal("Login", Forms.MainMenu.nama_user.Text)
         Assert.False(Forms.MainMenu.Panel6.Visible)
+        Assert.DoesNotContain(pelanggan, Forms.MainMenu.Panel7.Controls.Cast(Of Control))
         Assert.All(Tombol(), Sub(b) Assert.False(b.Visible OrElse b.Enabled))
     End Sub
 
