@@ -29,9 +29,7 @@ Public Class MainMenu
     Sub atur_header(waktu As Integer)
         ToolStripLabel1.AutoSize = True
         ToolStripLabel1.AutoSize = False
-        Dim w As Integer = nama_user.Width
-        Dim wi As Integer = Me.Width - nama_user.Width
-        ToolStripLabel1.Width = wi - 210
+        ToolStripLabel1.Width = Me.Width - nama_user.Width - 210
     End Sub
 
     ''' <summary>
