@@ -43,7 +43,7 @@ Public Class MainMenu
         SQLControl.JumlahData("tagihan where stat = 'A' and status = 'Belum Terbayar'", JumlahTagihan)
         SQLControl.JumlahData("tarif", JumlahTarif)
     End Sub
-    Private Sub MainMenu_Resize_1(sender As Object, e As EventArgs) Handles Me.Resize
+    Private Sub MainMenu_Resize(sender As Object, e As EventArgs) Handles Me.Resize
         atur_header(3)
     End Sub
     Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
@@ -113,7 +113,7 @@ Public Class MainMenu
         End If
     End Sub
 
-    Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs) Handles toolManageUser.Click
+    Private Sub toolManageUser_Click(sender As Object, e As EventArgs) Handles toolManageUser.Click
         SQLControl.MunculkeunForm(Frm_ManageUser)
     End Sub
 
