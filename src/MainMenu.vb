@@ -35,7 +35,7 @@ Public Class MainMenu
     ''' <summary>
     ''' Each argument is a table name followed by its WHERE clause. Customers, usage and bills count
     ''' only rows with stat = 'A', bills only when still 'Belum Terbayar', and tariffs count every
-    ''' row. The shown code calls this only from Load, so the tiles keep their first values.
+    ''' row. It is called only from Load, so the tiles keep their first values.
     ''' </summary>
     Sub cokotjumlahdata()
         SQLControl.JumlahData("pelanggan where stat = 'A'", JumlahPelanggan)
